@@ -337,7 +337,7 @@ Partial Public Class Procedura_guidata
             Dim p As Parity
             If cmbModbusParity.SelectedIndex = 0 Then
                 p = Parity.None
-            ElseIf cmbModbusParity.SelectedIndex = 1 Then
+            ElseIf cmbModbusParity.SelectedIndex = 2 Then
                 p = Parity.Even
             Else
                 p = Parity.Odd

@@ -312,7 +312,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         'apre dialog per far scegliere la wkdir
         wkdir = clsINI.INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
         With New FolderBrowserDialog

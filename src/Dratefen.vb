@@ -1,0 +1,15 @@
+Public Class DratefenTabControl
+    Inherits TabControl
+End Class
+
+Public Class DratefenTabPage
+    Inherits TabPage
+End Class
+
+Public Class DratefenGroupBox
+    Inherits GroupBox
+End Class
+
+Public Class DratefenTrackBar
+    Inherits TrackBar
+End Class

@@ -1,0 +1,106 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What the tests share: a form as the application makes it, an answerer for the dialogs the
+' program opens, and the module stand-in on a pty linked as /dev/ttyUSB0.
+Public Class Banco
+    Implements IDisposable
+
+    Public Const Porta As String = "/dev/ttyUSB0"
+    Public Const Dispositivo As String = "/tmp/ttyDEVtest"
+    Public Messaggi As New List(Of String)
+    Public Conferma As Boolean = True
+    Public FileDaUsare As String
+    Public Lingua As Integer = -1
+    Public Modulo As Dispositivo.Modulo
+    Public Log As New List(Of String)
+    Public F As Procedura_guidata
+    Private socat As Process
+    Private WithEvents risponditore As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal indirizzo As Integer = 0)
+        Procedura_guidata.default_ini = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.zc24do")
+        If indirizzo > 0 Then
+            socat = Process.Start("socat", "pty,raw,echo=0,link=" & Porta & " pty,raw,echo=0,link=" & Dispositivo)
+            Attendi(Function() IO.File.Exists(Porta) AndAlso IO.File.Exists(Dispositivo), 5)
+            Modulo = New Dispositivo.Modulo(indirizzo)
+            AddHandler Modulo.Richiesta, AddressOf Registra
+            Modulo.Avvia(Dispositivo)
+        End If
+        risponditore.Start()
+        F = New Procedura_guidata()
+        F.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Registra(ByVal riga As String)
+        SyncLock Log
+            Log.Add(riga)
+        End SyncLock
+    End Sub
+
+    Public Shared Function Attendi(ByVal condizione As Func(Of Boolean), ByVal secondi As Double) As Boolean
+        Dim t As Stopwatch = Stopwatch.StartNew()
+        Do Until condizione()
+            If t.Elapsed.TotalSeconds > secondi Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    Public Function Passo() As Integer
+        Return Array.IndexOf(F.tabs, F.TabControl1.TabPages(0))
+    End Function
+
+    Public Function UltimoMessaggio() As String
+        Return If(Messaggi.Count > 0, Messaggi(Messaggi.Count - 1), "")
+    End Function
+
+    ' Manual connection from step 1, as a user does it.
+    Public Sub Connetti(ByVal indirizzo As Integer)
+        F.ButtonHome.PerformClick()
+        F.btnRicercaMan.PerformClick()
+        F.cmbModbusCom.SelectedItem = Porta
+        F.numModbusAddr.Value = indirizzo
+        F.btnAvanti.PerformClick()
+    End Sub
+
+    Private Shared Function Cerca(Of T As Control)(ByVal c As Control) As IEnumerable(Of T)
+        Return c.Controls.OfType(Of T)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) Cerca(Of T)(x)))
+    End Function
+
+    Private Sub risponditore_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles risponditore.Tick
+        For Each modulo As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not modulo.Visible Then Continue For
+            If TypeOf modulo Is frmVisualizzaMessaggio Then
+                Dim m As frmVisualizzaMessaggio = DirectCast(modulo, frmVisualizzaMessaggio)
+                Messaggi.Add(m.txtMessaggio.Text)
+                m.DialogResult = If(Conferma OrElse Not m.btnAnnulla.Visible, DialogResult.OK, DialogResult.Cancel)
+            ElseIf TypeOf modulo Is frmSelezioneLinguaggio AndAlso Lingua >= 0 Then
+                DirectCast(modulo, frmSelezioneLinguaggio).cmbLingua.SelectedIndex = Lingua
+                DirectCast(modulo, frmSelezioneLinguaggio).btnOK.PerformClick()
+            ElseIf FileDaUsare IsNot Nothing AndAlso modulo IsNot F Then
+                ' the file dialog: type the name and press Open or Save
+                Dim nome As ComboBox = Cerca(Of ComboBox)(modulo).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                Dim ok As Button = Cerca(Of Button)(modulo).FirstOrDefault(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save"))
+                If nome IsNot Nothing AndAlso ok IsNot Nothing Then
+                    nome.Text = FileDaUsare
+                    ok.PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Conferma = True
+        If Not F.IsDisposed Then F.Close()
+        Application.DoEvents()
+        risponditore.Stop()
+        If Modulo IsNot Nothing Then Modulo.Ferma()
+        If socat IsNot Nothing Then
+            socat.Kill()
+            socat.WaitForExit()
+        End If
+    End Sub
+
+End Class
