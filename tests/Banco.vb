@@ -17,19 +17,36 @@ Public Class Banco
     Private socat As Process
     Private WithEvents risponditore As New Timer With {.Interval = 50}
 
-    Public Sub New(Optional ByVal indirizzo As Integer = 0)
+    Public Sub New(Optional ByVal indirizzo As Integer = 0, Optional ByVal pty As Boolean = False)
         Procedura_guidata.default_ini = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.zc24do")
-        If indirizzo > 0 Then
-            socat = Process.Start("socat", "pty,raw,echo=0,link=" & Porta & " pty,raw,echo=0,link=" & Dispositivo)
+        If indirizzo > 0 OrElse pty Then
+            Pulisci()
+            Dim avvio As New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Porta & " pty,raw,echo=0,link=" & Dispositivo)
+            avvio.UseShellExecute = False
+            avvio.RedirectStandardOutput = True
+            avvio.RedirectStandardError = True
+            socat = Process.Start(avvio)
             Attendi(Function() IO.File.Exists(Porta) AndAlso IO.File.Exists(Dispositivo), 5)
-            Modulo = New Dispositivo.Modulo(indirizzo)
-            AddHandler Modulo.Richiesta, AddressOf Registra
-            Modulo.Avvia(Dispositivo)
         End If
-        risponditore.Start()
-        F = New Procedura_guidata()
-        F.Show()
-        Application.DoEvents()
+        Try
+            If indirizzo > 0 Then
+                Modulo = New Dispositivo.Modulo(indirizzo)
+                AddHandler Modulo.Richiesta, AddressOf Registra
+                Modulo.Avvia(Dispositivo)
+            End If
+            risponditore.Start()
+            F = New Procedura_guidata()
+            F.Show()
+            Application.DoEvents()
+        Catch
+            Dispose()
+            Throw
+        End Try
+    End Sub
+
+    Private Shared Sub Pulisci()
+        IO.File.Delete(Porta)
+        IO.File.Delete(Dispositivo)
     End Sub
 
     Private Sub Registra(ByVal riga As String)
@@ -93,13 +110,14 @@ Public Class Banco
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Conferma = True
-        If Not F.IsDisposed Then F.Close()
+        If F IsNot Nothing AndAlso Not F.IsDisposed Then F.Close()
         Application.DoEvents()
         risponditore.Stop()
         If Modulo IsNot Nothing Then Modulo.Ferma()
         If socat IsNot Nothing Then
             socat.Kill()
             socat.WaitForExit()
+            Pulisci()
         End If
     End Sub
 

@@ -1,10 +1,12 @@
 /* LD_PRELOAD library for running against the module stand-in: a pty refuses the modem-line
-   ioctls that Mono's SerialPort.Open() makes; answer them as done with no lines set. */
+   ioctls that Mono's SerialPort.Open() makes, and parity; answer them as done with no lines set
+   and the port without parity. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <errno.h>
 #include <stdarg.h>
 #include <sys/ioctl.h>
+#include <termios.h>
 
 int ioctl(int fd, unsigned long req, ...)
 {
@@ -24,6 +26,22 @@ int ioctl(int fd, unsigned long req, ...)
             *(int *)arg = 0;
         errno = 0;
         return 0;
+    }
+    return r;
+}
+
+int tcsetattr(int fd, int act, const struct termios *t)
+{
+    static int (*real)(int, int, const struct termios *);
+    struct termios c;
+    int r;
+    if (!real)
+        real = (int (*)(int, int, const struct termios *))dlsym(RTLD_NEXT, "tcsetattr");
+    r = real(fd, act, t);
+    if (r == -1 && errno == EINVAL && (t->c_cflag & PARENB)) {
+        c = *t;
+        c.c_cflag &= ~(PARENB | PARODD);
+        r = real(fd, act, &c);
     }
     return r;
 }
