@@ -10,6 +10,7 @@ Public Class Banco
     Public Messaggi As New List(Of String)
     Public Conferma As Boolean = True
     Public FileDaUsare As String
+    Public Cartella As String
     Public Lingua As Integer = -1
     Public Modulo As Dispositivo.Modulo
     Public Log As New List(Of String)
@@ -96,6 +97,11 @@ Public Class Banco
             ElseIf TypeOf modulo Is frmSelezioneLinguaggio AndAlso Lingua >= 0 Then
                 DirectCast(modulo, frmSelezioneLinguaggio).cmbLingua.SelectedIndex = Lingua
                 DirectCast(modulo, frmSelezioneLinguaggio).btnOK.PerformClick()
+            ElseIf Cartella IsNot Nothing AndAlso Cerca(Of TreeView)(modulo).Any() Then
+                ' the folder dialog: select the folder and press OK
+                Dim albero As TreeView = Cerca(Of TreeView)(modulo).First()
+                albero.GetType().GetProperty("SelectedPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).SetValue(albero, Cartella)
+                Cerca(Of Button)(modulo).First(Function(x) x.Text = "OK").PerformClick()
             ElseIf FileDaUsare IsNot Nothing AndAlso modulo IsNot F Then
                 ' the file dialog: type the name and press Open or Save
                 Dim nome As ComboBox = Cerca(Of ComboBox)(modulo).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
