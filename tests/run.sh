@@ -4,6 +4,7 @@ set -e
 cd "$(dirname "$0")/.."
 gcc -shared -fPIC -O2 -o stubs/device/ptyfix.so stubs/device/ptyfix.c -ldl
 dotnet build -nologo tests/EasyZC24DO.Tests.vbproj
-RUNNER="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+PACCHETTI="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')"
+RUNNER="$PACCHETTI/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 HOME="$(mktemp -d)" LD_PRELOAD="$PWD/stubs/device/ptyfix.so" MONO_IOMAP=all \
   xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/EasyZC24DO.Tests.dll "$@"
