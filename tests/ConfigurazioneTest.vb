@@ -72,14 +72,20 @@ Public Class ConfigurazioneTest
         End Using
     End Sub
 
-    <Fact>
-    Public Sub SalvaScriveOgniChiave()
+    ' A new configuration saved from step 7 with the program's own button.
+    Private Shared Function Salvata() As String
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zc24do")
         Using b As Banco = Offline()
             Nuova(b)
             b.FileDaUsare = file
             b.F.btnSaveCfgFile.PerformClick()
         End Using
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub SalvaScriveOgniChiave()
+        Dim file As String = Salvata()
         Dim righe() As String = IO.File.ReadAllLines(file)
         Assert.Equal(36, righe.Length)
         Assert.Contains("MODBUS BAUD=" & "19200 baud,3", righe)
@@ -89,12 +95,7 @@ Public Class ConfigurazioneTest
 
     <Fact>
     Public Sub CaricaDaFileRiportaIValoriSalvati()
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zc24do")
-        Using b As Banco = Offline()
-            Nuova(b)
-            b.FileDaUsare = file
-            b.F.btnSaveCfgFile.PerformClick()
-        End Using
+        Dim file As String = Salvata()
         Using b As Banco = Offline()
             b.F.btnModCfg.PerformClick()
             b.FileDaUsare = file
