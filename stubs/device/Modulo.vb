@@ -58,21 +58,10 @@ Public Class Modulo
         Loop
     End Sub
 
-    Public Shared Function CRC16(ByVal dati() As Byte, ByVal n As Integer) As Integer
-        Dim crc As Integer = &HFFFF
-        For i As Integer = 0 To n - 1
-            crc = crc Xor dati(i)
-            For b As Integer = 1 To 8
-                crc = If((crc And 1) <> 0, (crc >> 1) Xor &HA001, crc >> 1)
-            Next
-        Next
-        Return crc
-    End Function
-
     ' Gives the reply to one request frame, or Nothing where the module keeps silent.
     Public Function Rispondi(ByVal r() As Byte) As Byte()
         If Silenzioso OrElse r.Length < 4 OrElse r(0) <> Indirizzo Then Return Nothing
-        If CRC16(r, r.Length - 2) <> r(r.Length - 2) + r(r.Length - 1) * 256 Then Return Nothing
+        If Controlli.clsModbus.CRC16(r, r.Length - 2) <> r(r.Length - 2) + r(r.Length - 1) * 256 Then Return Nothing
         Dim f As Integer = r(1)
         Dim out As New List(Of Byte) From {r(0), r(1)}
         Dim inizio As Integer = r(2) * 256 + r(3)
@@ -111,7 +100,7 @@ Public Class Modulo
     End Function
 
     Private Function ConCRC(ByVal out As List(Of Byte)) As Byte()
-        Dim crc As Integer = CRC16(out.ToArray(), out.Count)
+        Dim crc As Integer = Controlli.clsModbus.CRC16(out, out.Count)
         out.Add(CByte(crc And 255))
         out.Add(CByte(crc >> 8))
         Return out.ToArray()
