@@ -70,6 +70,13 @@ Public Class Banco
         Return Array.IndexOf(F.tabs, F.TabControl1.TabPages(0))
     End Function
 
+    Public Const Nascosti As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ' The serial port object the program talks through.
+    Public Function Seriale() As Controlli.clsSeriale
+        Return DirectCast(GetType(Procedura_guidata).GetField("mCom", Nascosti).GetValue(F), Controlli.clsSeriale)
+    End Function
+
     Public Function UltimoMessaggio() As String
         Return If(Messaggi.Count > 0, Messaggi(Messaggi.Count - 1), "")
     End Function
@@ -100,7 +107,7 @@ Public Class Banco
             ElseIf Cartella IsNot Nothing AndAlso Cerca(Of TreeView)(modulo).Any() Then
                 ' the folder dialog: select the folder and press OK
                 Dim albero As TreeView = Cerca(Of TreeView)(modulo).First()
-                albero.GetType().GetProperty("SelectedPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).SetValue(albero, Cartella)
+                albero.GetType().GetProperty("SelectedPath", Nascosti Or Reflection.BindingFlags.Public).SetValue(albero, Cartella)
                 Cerca(Of Button)(modulo).First(Function(x) x.Text = "OK").PerformClick()
             ElseIf FileDaUsare IsNot Nothing AndAlso modulo IsNot F Then
                 ' the file dialog: type the name and press Open or Save

@@ -169,9 +169,8 @@ Public Class ConfigurazioneTest
 
     ' The serial port the program opened last.
     Private Shared Function Porta(ByVal b As Banco) As IO.Ports.SerialPort
-        Const Nascosti As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim com As Object = GetType(Procedura_guidata).GetField("mCom", Nascosti).GetValue(b.F)
-        Return DirectCast(com.GetType().GetField("porta", Nascosti).GetValue(com), IO.Ports.SerialPort)
+        Dim com As Controlli.clsSeriale = b.Seriale()
+        Return DirectCast(com.GetType().GetField("porta", Banco.Nascosti).GetValue(com), IO.Ports.SerialPort)
     End Function
 
     <Fact>

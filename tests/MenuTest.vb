@@ -50,7 +50,7 @@ Public Class MenuTest
             b.F.ExitToolStripMenuItem.PerformClick()
             Assert.Equal(Testi.FinePrg, b.UltimoMessaggio())
             Assert.True(b.F.Visible)
-            Dim com As Controlli.clsSeriale = DirectCast(GetType(Procedura_guidata).GetField("mCom", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b.F), Controlli.clsSeriale)
+            Dim com As Controlli.clsSeriale = b.Seriale()
             Assert.True(com.Serial_isOpen())
             b.Conferma = True
             b.F.ExitToolStripMenuItem.PerformClick()
