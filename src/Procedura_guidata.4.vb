@@ -377,11 +377,12 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim versString As Version = Nothing
         Dim url As String = ""
+        Dim reader As Xml.XmlTextReader = Nothing
         Try
             ' The path may be a local file or a URI, since XmlTextReader accepts both.
             Dim path As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
 
-            Dim reader As New Xml.XmlTextReader(path)
+            reader = New Xml.XmlTextReader(path)
             ' The DOCTYPE is skipped rather than processed.
             reader.DtdProcessing = Xml.DtdProcessing.Ignore
 
@@ -425,6 +426,8 @@ Partial Public Class Procedura_guidata
         Catch ex As Exception
 
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Sub
@@ -601,163 +604,193 @@ Partial Public Class Procedura_guidata
 
         Dim msg(1) As Integer
         Timer4.Stop()
+        Try
 
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 1) <> 0) Then
-            msg(0) = msg(0) And (Not 1)
-            PictureOUT1.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 1
-            PictureOUT1.BackgroundImage = My.Resources.led_acceso
-        End If
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 1) <> 0) Then
+                msg(0) = msg(0) And (Not 1)
+                PictureOUT1.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 1
+                PictureOUT1.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut2.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 2) <> 0) Then
-            msg(0) = msg(0) And (Not 2)
-            PictureOUT2.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 2
-            PictureOUT2.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 2) <> 0) Then
+                msg(0) = msg(0) And (Not 2)
+                PictureOUT2.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 2
+                PictureOUT2.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut3.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 4) <> 0) Then
-            msg(0) = msg(0) And (Not 4)
-            PictureOUT3.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 4
-            PictureOUT3.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 4) <> 0) Then
+                msg(0) = msg(0) And (Not 4)
+                PictureOUT3.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 4
+                PictureOUT3.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut4.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 8) <> 0) Then
-            msg(0) = msg(0) And (Not 8)
-            PictureOUT4.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 8
-            PictureOUT4.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 8) <> 0) Then
+                msg(0) = msg(0) And (Not 8)
+                PictureOUT4.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 8
+                PictureOUT4.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut5.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 16) <> 0) Then
-            msg(0) = msg(0) And (Not 16)
-            PictureOUT5.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 16
-            PictureOUT5.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 16) <> 0) Then
+                msg(0) = msg(0) And (Not 16)
+                PictureOUT5.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 16
+                PictureOUT5.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut6.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 32) <> 0) Then
-            msg(0) = msg(0) And (Not 32)
-            PictureOUT6.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 32
-            PictureOUT6.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 32) <> 0) Then
+                msg(0) = msg(0) And (Not 32)
+                PictureOUT6.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 32
+                PictureOUT6.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut7.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 64) <> 0) Then
-            msg(0) = msg(0) And (Not 64)
-            PictureOUT7.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 64
-            PictureOUT7.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 64) <> 0) Then
+                msg(0) = msg(0) And (Not 64)
+                PictureOUT7.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 64
+                PictureOUT7.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut8.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(2, 1)
-        If ((msg(0) And 128) <> 0) Then
-            msg(0) = msg(0) And (Not 128)
-            PictureOUT8.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 128
-            PictureOUT8.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(2, 1)
+            If ((msg(0) And 128) <> 0) Then
+                msg(0) = msg(0) And (Not 128)
+                PictureOUT8.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 128
+                PictureOUT8.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(2, msg(0))
+            mRtu.Write_Single_Register(2, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut9.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        ' OUT9 and OUT10 live in register 3, bits 0 and 1, matching the layout Timer4 reads.
-        msg = mRtu.Read_Holding_Registers(3, 1)
+        Try
+            ' OUT9 and OUT10 live in register 3, bits 0 and 1, matching the layout Timer4 reads.
+            msg = mRtu.Read_Holding_Registers(3, 1)
 
-        If ((msg(0) And 1) <> 0) Then
-            msg(0) = msg(0) And (Not 1)
-            PictureOUT9.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 1
-            PictureOUT9.BackgroundImage = My.Resources.led_acceso
-        End If
+            If ((msg(0) And 1) <> 0) Then
+                msg(0) = msg(0) And (Not 1)
+                PictureOUT9.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 1
+                PictureOUT9.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(3, msg(0))
+            mRtu.Write_Single_Register(3, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
     Private Sub ButtonOut10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOut10.Click
         Dim msg(1) As Integer
         Timer4.Stop()
-        msg = mRtu.Read_Holding_Registers(3, 1)
-        If ((msg(0) And 2) <> 0) Then
-            msg(0) = msg(0) And (Not 2)
-            PictureOUT10.BackgroundImage = My.Resources.led_spento
-        Else
-            msg(0) = msg(0) Or 2
-            PictureOUT10.BackgroundImage = My.Resources.led_acceso
-        End If
+        Try
+            msg = mRtu.Read_Holding_Registers(3, 1)
+            If ((msg(0) And 2) <> 0) Then
+                msg(0) = msg(0) And (Not 2)
+                PictureOUT10.BackgroundImage = My.Resources.led_spento
+            Else
+                msg(0) = msg(0) Or 2
+                PictureOUT10.BackgroundImage = My.Resources.led_acceso
+            End If
 
-        mRtu.Write_Single_Register(3, msg(0))
+            mRtu.Write_Single_Register(3, msg(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 

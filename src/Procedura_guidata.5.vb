@@ -9,28 +9,32 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         ' Timer4 is stopped for the whole read-modify-write and started again only after the
-        ' write, so it cannot fire between reading register 3 and writing it back.
+        ' write or a failed exchange, so it cannot fire between reading register 3 and writing it
+        ' back.
         Timer4.Stop()
-        ' Outputs 11 to 16 share holding register 3, in bits 2 to 7. Reading the register first
-        ' lets the write keep every other output's bit as it was.
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        ' A set bit means the output is on, so this click turns it off. A clear bit means it is
-        ' off, so this click turns it on.
-        If (temp And &H4) <> 0 Then
-            ' &HFFFFFFFB is Not &H4, so it clears bit 2 and nothing else. For example, a register
-            ' holding &H0C becomes &H08.
-            st(0) = st(0) And &HFFFFFFFB
-            ' The LED shows the value about to be written. It is not read back from the module
-            ' after the write.
-            PictureOUT11.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H4
-            PictureOUT11.BackgroundImage = My.Resources.led_acceso
-        End If
-        ' The whole register goes back with only this output's bit changed, so outputs 12 to 16
-        ' keep the state just read.
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            ' Outputs 11 to 16 share holding register 3, in bits 2 to 7. Reading the register first
+            ' lets the write keep every other output's bit as it was.
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            ' A set bit means the output is on, so this click turns it off. A clear bit means it is
+            ' off, so this click turns it on.
+            If (temp And &H4) <> 0 Then
+                ' &HFFFFFFFB is Not &H4, so it clears bit 2 and nothing else. For example, a register
+                ' holding &H0C becomes &H08.
+                st(0) = st(0) And &HFFFFFFFB
+                ' The LED shows the value about to be written. It is not read back from the module
+                ' after the write.
+                PictureOUT11.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H4
+                PictureOUT11.BackgroundImage = My.Resources.led_acceso
+            End If
+            ' The whole register goes back with only this output's bit changed, so outputs 12 to 16
+            ' keep the state just read.
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -39,17 +43,20 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        ' This is the same toggle as OUT11, but on bit 3 (&H8) of register 3.
-        If (temp And &H8) <> 0 Then
-            st(0) = st(0) And &HFFFFFFF7
-            PictureOUT12.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H8
-            PictureOUT12.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            ' This is the same toggle as OUT11, but on bit 3 (&H8) of register 3.
+            If (temp And &H8) <> 0 Then
+                st(0) = st(0) And &HFFFFFFF7
+                PictureOUT12.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H8
+                PictureOUT12.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -58,16 +65,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        If (temp And &H10) <> 0 Then
-            st(0) = st(0) And &HFFFFFFEF
-            PictureOUT13.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H10
-            PictureOUT13.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            If (temp And &H10) <> 0 Then
+                st(0) = st(0) And &HFFFFFFEF
+                PictureOUT13.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H10
+                PictureOUT13.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -76,16 +86,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        If (temp And &H20) <> 0 Then
-            st(0) = st(0) And &HFFFFFFDF
-            PictureOUT14.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H20
-            PictureOUT14.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            If (temp And &H20) <> 0 Then
+                st(0) = st(0) And &HFFFFFFDF
+                PictureOUT14.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H20
+                PictureOUT14.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -94,16 +107,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        If (temp And &H40) <> 0 Then
-            st(0) = st(0) And &HFFFFFFBF
-            PictureOUT15.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H40
-            PictureOUT15.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            If (temp And &H40) <> 0 Then
+                st(0) = st(0) And &HFFFFFFBF
+                PictureOUT15.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H40
+                PictureOUT15.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -112,16 +128,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H3, 1)
-        temp = st(0)
-        If (temp And &H80) <> 0 Then
-            st(0) = st(0) And &HFFFFFF7F
-            PictureOUT16.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H80
-            PictureOUT16.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H3, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H3, 1)
+            temp = st(0)
+            If (temp And &H80) <> 0 Then
+                st(0) = st(0) And &HFFFFFF7F
+                PictureOUT16.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H80
+                PictureOUT16.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H3, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -130,21 +149,24 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        ' Outputs 17 to 24 share holding register 4, in bits 0 to 7. OUT17 is &H1 and OUT24 is
-        ' &H80.
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H1) <> 0 Then
-            ' &HFFFFFFFE is Not &H1, so it clears bit 0 only. For example, &H03 becomes &H02.
-            st(0) = st(0) And &HFFFFFFFE
-            PictureOUT17.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H1
-            PictureOUT17.BackgroundImage = My.Resources.led_acceso
-        End If
-        ' This writes register 4, the same register just read, so outputs 18 to 24 keep their
-        ' bits.
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            ' Outputs 17 to 24 share holding register 4, in bits 0 to 7. OUT17 is &H1 and OUT24 is
+            ' &H80.
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H1) <> 0 Then
+                ' &HFFFFFFFE is Not &H1, so it clears bit 0 only. For example, &H03 becomes &H02.
+                st(0) = st(0) And &HFFFFFFFE
+                PictureOUT17.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H1
+                PictureOUT17.BackgroundImage = My.Resources.led_acceso
+            End If
+            ' This writes register 4, the same register just read, so outputs 18 to 24 keep their
+            ' bits.
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -152,17 +174,20 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        ' OUT18 is bit 1 (&H2) of register 4.
-        If (temp And &H2) <> 0 Then
-            st(0) = st(0) And &HFFFFFFFD
-            PictureOUT18.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H2
-            PictureOUT18.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            ' OUT18 is bit 1 (&H2) of register 4.
+            If (temp And &H2) <> 0 Then
+                st(0) = st(0) And &HFFFFFFFD
+                PictureOUT18.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H2
+                PictureOUT18.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -170,16 +195,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H4) <> 0 Then
-            st(0) = st(0) And &HFFFFFFFB
-            PictureOUT19.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H4
-            PictureOUT19.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H4) <> 0 Then
+                st(0) = st(0) And &HFFFFFFFB
+                PictureOUT19.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H4
+                PictureOUT19.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -187,16 +215,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H8) <> 0 Then
-            st(0) = st(0) And &HFFFFFFF7
-            PictureOUT20.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H8
-            PictureOUT20.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H8) <> 0 Then
+                st(0) = st(0) And &HFFFFFFF7
+                PictureOUT20.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H8
+                PictureOUT20.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -205,16 +236,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H10) <> 0 Then
-            st(0) = st(0) And &HFFFFFFEF
-            PictureOUT21.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H10
-            PictureOUT21.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H10) <> 0 Then
+                st(0) = st(0) And &HFFFFFFEF
+                PictureOUT21.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H10
+                PictureOUT21.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -223,16 +257,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H20) <> 0 Then
-            st(0) = st(0) And &HFFFFFFDF
-            PictureOUT22.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H20
-            PictureOUT22.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H20) <> 0 Then
+                st(0) = st(0) And &HFFFFFFDF
+                PictureOUT22.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H20
+                PictureOUT22.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -241,16 +278,19 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H40) <> 0 Then
-            st(0) = st(0) And &HFFFFFFBF
-            PictureOUT23.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H40
-            PictureOUT23.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H40) <> 0 Then
+                st(0) = st(0) And &HFFFFFFBF
+                PictureOUT23.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H40
+                PictureOUT23.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
 
@@ -259,17 +299,20 @@ Partial Public Class Procedura_guidata
         Dim st(1) As Integer
         Dim temp As Integer
         Timer4.Stop()
-        st = mRtu.Read_Holding_Registers(&H4, 1)
-        temp = st(0)
-        If (temp And &H80) <> 0 Then
-            ' &HFFFFFF7F is Not &H80, so it clears bit 7 only. For example, &HFF becomes &H7F.
-            st(0) = st(0) And &HFFFFFF7F
-            PictureOUT24.BackgroundImage = My.Resources.led_spento
-        Else
-            st(0) = st(0) Or &H80
-            PictureOUT24.BackgroundImage = My.Resources.led_acceso
-        End If
-        mRtu.Write_Single_Register(&H4, st(0))
+        Try
+            st = mRtu.Read_Holding_Registers(&H4, 1)
+            temp = st(0)
+            If (temp And &H80) <> 0 Then
+                ' &HFFFFFF7F is Not &H80, so it clears bit 7 only. For example, &HFF becomes &H7F.
+                st(0) = st(0) And &HFFFFFF7F
+                PictureOUT24.BackgroundImage = My.Resources.led_spento
+            Else
+                st(0) = st(0) Or &H80
+                PictureOUT24.BackgroundImage = My.Resources.led_acceso
+            End If
+            mRtu.Write_Single_Register(&H4, st(0))
+        Catch ex As Exception
+        End Try
         Timer4.Start()
     End Sub
     Private Sub ComboBoxErrorMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxErrorMode.SelectedIndexChanged

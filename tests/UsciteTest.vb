@@ -37,6 +37,9 @@ Public Class UsciteTest
             b.Connetti(3)
             b.F.btnTestCfg.PerformClick()
             b.Modulo.Silenzioso = True
+            b.F.ButtonOut1.PerformClick()
+            b.F.ButtonOut24.PerformClick()
+            Assert.True(b.F.Timer4.Enabled)
             Assert.True(Banco.Attendi(Function() b.Passo() = 1, 10))
             Assert.Equal(Testi.CambioParModbus, b.UltimoMessaggio())
             Assert.False(b.F.Timer4.Enabled)
