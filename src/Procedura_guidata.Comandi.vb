@@ -350,7 +350,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         ' All three timers are stopped so that no output poll, search or port scan runs after
         ' returning to step 1.
         Timer4.Stop()
@@ -375,7 +375,7 @@ Partial Public Class Procedura_guidata
     End Function
 
     Private Sub checkVersione()
-        Dim versString As Version = Nothing
+        Dim versione As Version = Nothing
         Dim url As String = ""
         Dim reader As Xml.XmlTextReader = Nothing
         Try
@@ -392,7 +392,7 @@ Partial Public Class Procedura_guidata
 
 
             ' Only a root element whose name matches the INI value is scanned; otherwise
-            ' versString stays Nothing. nodeName keeps the last element opened, so text is taken
+            ' versione stays Nothing. nodeName keeps the last element opened, so text is taken
             ' from any "version" or "url" element at any depth.
             If reader.NodeType = Xml.XmlNodeType.Element And reader.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
                 Do While (reader.Read())
@@ -400,7 +400,7 @@ Partial Public Class Procedura_guidata
                         nodeName = reader.Name
                     ElseIf reader.NodeType = Xml.XmlNodeType.Text And reader.HasValue Then
                         If nodeName = "version" Then
-                            versString = convertVersionDratefen(reader.Value)
+                            versione = convertVersionDratefen(reader.Value)
 
                         ElseIf nodeName = "url" Then
                             url = reader.Value
@@ -413,7 +413,7 @@ Partial Public Class Procedura_guidata
 
             ' Version.CompareTo(Nothing) returns a positive value. So when no "version" text was
             ' found, the check reports the program as up to date rather than offering an update.
-            If (System.Reflection.Assembly.GetExecutingAssembly().GetName.Version.CompareTo(versString) < 0) Then
+            If (System.Reflection.Assembly.GetExecutingAssembly().GetName.Version.CompareTo(versione) < 0) Then
                 If visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
 
                     ' An empty url makes Process.Start throw, and the handler reports that as an

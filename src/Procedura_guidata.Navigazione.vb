@@ -413,7 +413,7 @@ Partial Public Class Procedura_guidata
     Private Function checkConnected(ByVal com As String, ByVal baud As Integer, ByVal p As Integer, ByVal addr As Integer) As Boolean
 
         Dim parity As IO.Ports.Parity
-        Dim int32() As Integer
+        Dim registri() As Integer
 
         Try
             If mCom.Serial_isOpen Then
@@ -435,15 +435,15 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
             mRtu.Address = addr
 
-            ReDim int32(-1)
-            int32 = mRtu.Read_Holding_Registers(0, 2)
+            ReDim registri(-1)
+            registri = mRtu.Read_Holding_Registers(0, 2)
 
             ' The device is accepted only if both registers come back and the high byte of
             ' register 0 equals 33. On success the port stays open for later operations, and
             ' register 1 is kept in fw for the status text. Every failure path closes the port.
-            If int32.Length = 2 Then
-                If int32(0) \ 256 = 33 Then
-                    fw = int32(1)
+            If registri.Length = 2 Then
+                If registri(0) \ 256 = 33 Then
+                    fw = registri(1)
                     checkConnected = True
                 Else
                     mCom.Serial_Close()

@@ -95,24 +95,24 @@ Public Class Banco
     End Function
 
     Private Sub risponditore_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles risponditore.Tick
-        For Each modulo As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not modulo.Visible Then Continue For
-            If TypeOf modulo Is frmVisualizzaMessaggio Then
-                Dim m As frmVisualizzaMessaggio = DirectCast(modulo, frmVisualizzaMessaggio)
+        For Each finestra As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not finestra.Visible Then Continue For
+            If TypeOf finestra Is frmVisualizzaMessaggio Then
+                Dim m As frmVisualizzaMessaggio = DirectCast(finestra, frmVisualizzaMessaggio)
                 Messaggi.Add(m.txtMessaggio.Text)
                 m.DialogResult = If(Conferma OrElse Not m.btnAnnulla.Visible, DialogResult.OK, DialogResult.Cancel)
-            ElseIf TypeOf modulo Is frmSelezioneLinguaggio AndAlso Lingua >= 0 Then
-                DirectCast(modulo, frmSelezioneLinguaggio).cmbLingua.SelectedIndex = Lingua
-                DirectCast(modulo, frmSelezioneLinguaggio).btnOK.PerformClick()
-            ElseIf Cartella IsNot Nothing AndAlso Cerca(Of TreeView)(modulo).Any() Then
+            ElseIf TypeOf finestra Is frmSelezioneLinguaggio AndAlso Lingua >= 0 Then
+                DirectCast(finestra, frmSelezioneLinguaggio).cmbLingua.SelectedIndex = Lingua
+                DirectCast(finestra, frmSelezioneLinguaggio).btnOK.PerformClick()
+            ElseIf Cartella IsNot Nothing AndAlso Cerca(Of TreeView)(finestra).Any() Then
                 ' the folder dialog: select the folder and press OK
-                Dim albero As TreeView = Cerca(Of TreeView)(modulo).First()
+                Dim albero As TreeView = Cerca(Of TreeView)(finestra).First()
                 albero.GetType().GetProperty("SelectedPath", Nascosti Or Reflection.BindingFlags.Public).SetValue(albero, Cartella)
-                Cerca(Of Button)(modulo).First(Function(x) x.Text = "OK").PerformClick()
-            ElseIf FileDaUsare IsNot Nothing AndAlso modulo IsNot F Then
+                Cerca(Of Button)(finestra).First(Function(x) x.Text = "OK").PerformClick()
+            ElseIf FileDaUsare IsNot Nothing AndAlso finestra IsNot F Then
                 ' the file dialog: type the name and press Open or Save
-                Dim nome As ComboBox = Cerca(Of ComboBox)(modulo).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                Dim ok As Button = Cerca(Of Button)(modulo).FirstOrDefault(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save"))
+                Dim nome As ComboBox = Cerca(Of ComboBox)(finestra).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                Dim ok As Button = Cerca(Of Button)(finestra).FirstOrDefault(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save"))
                 If nome IsNot Nothing AndAlso ok IsNot Nothing Then
                     nome.Text = FileDaUsare
                     ok.PerformClick()
