@@ -100,45 +100,44 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub loadCfgDefFromFile()
         Try
-            Dim defaultfilename As String = default_ini
-            decodeCmb(ComboBoxProtType, clsINI.INI_LEGGI(defaultfilename, sezMain, KeyProtType, ""))
-            decodeCmb(ComboBoxParamFrom, clsINI.INI_LEGGI(defaultfilename, sezMain, KeyProtParFrom, ""))
+            decodeCmb(ComboBoxProtType, clsINI.INI_LEGGI(default_ini, sezMain, KeyProtType, ""))
+            decodeCmb(ComboBoxParamFrom, clsINI.INI_LEGGI(default_ini, sezMain, KeyProtParFrom, ""))
 
-            decodeCmb(ComboBoxModbusNewBaud, clsINI.INI_LEGGI(defaultfilename, sezMain, keyNewMBbaud, ""))
-            decodeCmb(ComboBoxModbusNewParity, clsINI.INI_LEGGI(defaultfilename, sezMain, keyNewMBparity, ""))
-            ModbusNewAddr.Value = clsINI.INI_LEGGI(defaultfilename, sezMain, keyNewMBaddr, "")
-            ModbusNewDelay.Value = clsINI.INI_LEGGI(defaultfilename, sezMain, keyNewMBdelay, "")
-            CANAddr.Value = clsINI.INI_LEGGI(defaultfilename, sezMain, keyCANAddr, "")
-            decodeCmb(ComboBoxCANBaud, clsINI.INI_LEGGI(defaultfilename, sezMain, keyCANBaud, ""))
+            decodeCmb(ComboBoxModbusNewBaud, clsINI.INI_LEGGI(default_ini, sezMain, keyNewMBbaud, ""))
+            decodeCmb(ComboBoxModbusNewParity, clsINI.INI_LEGGI(default_ini, sezMain, keyNewMBparity, ""))
+            ModbusNewAddr.Value = clsINI.INI_LEGGI(default_ini, sezMain, keyNewMBaddr, "")
+            ModbusNewDelay.Value = clsINI.INI_LEGGI(default_ini, sezMain, keyNewMBdelay, "")
+            CANAddr.Value = clsINI.INI_LEGGI(default_ini, sezMain, keyCANAddr, "")
+            decodeCmb(ComboBoxCANBaud, clsINI.INI_LEGGI(default_ini, sezMain, keyCANBaud, ""))
 
-            decodeCmb(ComboBoxModbusFailMode, clsINI.INI_LEGGI(defaultfilename, sezMain, keyModbusOutFailMode, ""))
-            TrackBarTimeoutFail.Value = clsINI.INI_LEGGI(defaultfilename, sezMain, keyModbusOutFailTimeout, "")
+            decodeCmb(ComboBoxModbusFailMode, clsINI.INI_LEGGI(default_ini, sezMain, keyModbusOutFailMode, ""))
+            TrackBarTimeoutFail.Value = clsINI.INI_LEGGI(default_ini, sezMain, keyModbusOutFailTimeout, "")
 
-            decodeCmb(ComboBoxErrorMode, clsINI.INI_LEGGI(defaultfilename, sezMain, keyErrorModeOut, ""))
-            decodeCmb(ComboBoxError1, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue1Out, ""))
-            decodeCmb(ComboBoxError2, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue2Out, ""))
-            decodeCmb(ComboBoxError3, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue3Out, ""))
-            decodeCmb(ComboBoxError4, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue4Out, ""))
-            decodeCmb(ComboBoxError5, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue5Out, ""))
-            decodeCmb(ComboBoxError6, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue6Out, ""))
-            decodeCmb(ComboBoxError7, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue7Out, ""))
-            decodeCmb(ComboBoxError8, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue8Out, ""))
-            decodeCmb(ComboBoxError9, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue9Out, ""))
-            decodeCmb(ComboBoxError10, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue10Out, ""))
-            decodeCmb(ComboBoxError11, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue11Out, ""))
-            decodeCmb(ComboBoxError12, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue12Out, ""))
-            decodeCmb(ComboBoxError13, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue13Out, ""))
-            decodeCmb(ComboBoxError14, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue14Out, ""))
-            decodeCmb(ComboBoxError15, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue15Out, ""))
-            decodeCmb(ComboBoxError16, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue16Out, ""))
-            decodeCmb(ComboBoxError17, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue17Out, ""))
-            decodeCmb(ComboBoxError18, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue18Out, ""))
-            decodeCmb(ComboBoxError19, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue19Out, ""))
-            decodeCmb(ComboBoxError20, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue20Out, ""))
-            decodeCmb(ComboBoxError21, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue21Out, ""))
-            decodeCmb(ComboBoxError22, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue22Out, ""))
-            decodeCmb(ComboBoxError23, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue23Out, ""))
-            decodeCmb(ComboBoxError24, clsINI.INI_LEGGI(defaultfilename, sezMain, keySafeValue24Out, ""))
+            decodeCmb(ComboBoxErrorMode, clsINI.INI_LEGGI(default_ini, sezMain, keyErrorModeOut, ""))
+            decodeCmb(ComboBoxError1, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue1Out, ""))
+            decodeCmb(ComboBoxError2, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue2Out, ""))
+            decodeCmb(ComboBoxError3, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue3Out, ""))
+            decodeCmb(ComboBoxError4, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue4Out, ""))
+            decodeCmb(ComboBoxError5, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue5Out, ""))
+            decodeCmb(ComboBoxError6, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue6Out, ""))
+            decodeCmb(ComboBoxError7, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue7Out, ""))
+            decodeCmb(ComboBoxError8, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue8Out, ""))
+            decodeCmb(ComboBoxError9, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue9Out, ""))
+            decodeCmb(ComboBoxError10, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue10Out, ""))
+            decodeCmb(ComboBoxError11, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue11Out, ""))
+            decodeCmb(ComboBoxError12, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue12Out, ""))
+            decodeCmb(ComboBoxError13, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue13Out, ""))
+            decodeCmb(ComboBoxError14, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue14Out, ""))
+            decodeCmb(ComboBoxError15, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue15Out, ""))
+            decodeCmb(ComboBoxError16, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue16Out, ""))
+            decodeCmb(ComboBoxError17, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue17Out, ""))
+            decodeCmb(ComboBoxError18, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue18Out, ""))
+            decodeCmb(ComboBoxError19, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue19Out, ""))
+            decodeCmb(ComboBoxError20, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue20Out, ""))
+            decodeCmb(ComboBoxError21, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue21Out, ""))
+            decodeCmb(ComboBoxError22, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue22Out, ""))
+            decodeCmb(ComboBoxError23, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue23Out, ""))
+            decodeCmb(ComboBoxError24, clsINI.INI_LEGGI(default_ini, sezMain, keySafeValue24Out, ""))
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.ErrLoadFileDef, ex)
         End Try
@@ -198,7 +197,6 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 1000
             ' buffers
             Dim rep() As Integer = {}
-            Dim b1() As Byte = {}
 
             pBar1.Value = 10
 

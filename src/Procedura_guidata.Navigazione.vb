@@ -87,12 +87,10 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub cambiaLingua(ByVal b As Boolean)
         Dim frm As frmSelezioneLinguaggio = New frmSelezioneLinguaggio(cult)
-        Dim frmCult As String
 
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            frmCult = frm.cult
             'salvo
-            clsINI.INI_SCRIVI(inifile, sezGenerale, keyLang, frmCult)
+            clsINI.INI_SCRIVI(inifile, sezGenerale, keyLang, frm.cult)
             If b Then
                 visualizzaMsg(My.Resources.avvertimentoRestart)
             End If

@@ -7,7 +7,6 @@ Partial Public Class Procedura_guidata
     Private Sub ButtonOut11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut11.Click
         ' Only st(0) is used. The array is replaced by the one Read_Holding_Registers returns.
         Dim st(1) As Integer
-        Dim temp As Integer
         ' Timer4 is stopped for the whole read-modify-write and started again only after the
         ' write or a failed exchange, so it cannot fire between reading register 3 and writing it
         ' back.
@@ -16,10 +15,9 @@ Partial Public Class Procedura_guidata
             ' Outputs 11 to 16 share holding register 3, in bits 2 to 7. Reading the register first
             ' lets the write keep every other output's bit as it was.
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
             ' A set bit means the output is on, so this click turns it off. A clear bit means it is
             ' off, so this click turns it on.
-            If (temp And &H4) <> 0 Then
+            If (st(0) And &H4) <> 0 Then
                 ' &HFFFFFFFB is Not &H4, so it clears bit 2 and nothing else. For example, a register
                 ' holding &H0C becomes &H08.
                 st(0) = st(0) And &HFFFFFFFB
@@ -39,15 +37,12 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut12.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
             ' This is the same toggle as OUT11, but on bit 3 (&H8) of register 3.
-            If (temp And &H8) <> 0 Then
+            If (st(0) And &H8) <> 0 Then
                 st(0) = st(0) And &HFFFFFFF7
                 PictureOUT12.BackgroundImage = My.Resources.led_spento
             Else
@@ -61,14 +56,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut13.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
-            If (temp And &H10) <> 0 Then
+            If (st(0) And &H10) <> 0 Then
                 st(0) = st(0) And &HFFFFFFEF
                 PictureOUT13.BackgroundImage = My.Resources.led_spento
             Else
@@ -82,14 +74,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut14.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
-            If (temp And &H20) <> 0 Then
+            If (st(0) And &H20) <> 0 Then
                 st(0) = st(0) And &HFFFFFFDF
                 PictureOUT14.BackgroundImage = My.Resources.led_spento
             Else
@@ -103,14 +92,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut15.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
-            If (temp And &H40) <> 0 Then
+            If (st(0) And &H40) <> 0 Then
                 st(0) = st(0) And &HFFFFFFBF
                 PictureOUT15.BackgroundImage = My.Resources.led_spento
             Else
@@ -124,14 +110,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut16.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H3, 1)
-            temp = st(0)
-            If (temp And &H80) <> 0 Then
+            If (st(0) And &H80) <> 0 Then
                 st(0) = st(0) And &HFFFFFF7F
                 PictureOUT16.BackgroundImage = My.Resources.led_spento
             Else
@@ -145,16 +128,13 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut17.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             ' Outputs 17 to 24 share holding register 4, in bits 0 to 7. OUT17 is &H1 and OUT24 is
             ' &H80.
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H1) <> 0 Then
+            If (st(0) And &H1) <> 0 Then
                 ' &HFFFFFFFE is Not &H1, so it clears bit 0 only. For example, &H03 becomes &H02.
                 st(0) = st(0) And &HFFFFFFFE
                 PictureOUT17.BackgroundImage = My.Resources.led_spento
@@ -172,13 +152,11 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonOut18_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut18.Click
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
             ' OUT18 is bit 1 (&H2) of register 4.
-            If (temp And &H2) <> 0 Then
+            If (st(0) And &H2) <> 0 Then
                 st(0) = st(0) And &HFFFFFFFD
                 PictureOUT18.BackgroundImage = My.Resources.led_spento
             Else
@@ -193,12 +171,10 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonOut19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut19.Click
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H4) <> 0 Then
+            If (st(0) And &H4) <> 0 Then
                 st(0) = st(0) And &HFFFFFFFB
                 PictureOUT19.BackgroundImage = My.Resources.led_spento
             Else
@@ -213,12 +189,10 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonOut20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut20.Click
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H8) <> 0 Then
+            If (st(0) And &H8) <> 0 Then
                 st(0) = st(0) And &HFFFFFFF7
                 PictureOUT20.BackgroundImage = My.Resources.led_spento
             Else
@@ -232,14 +206,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut21_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut21.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H10) <> 0 Then
+            If (st(0) And &H10) <> 0 Then
                 st(0) = st(0) And &HFFFFFFEF
                 PictureOUT21.BackgroundImage = My.Resources.led_spento
             Else
@@ -253,14 +224,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut22_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut22.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H20) <> 0 Then
+            If (st(0) And &H20) <> 0 Then
                 st(0) = st(0) And &HFFFFFFDF
                 PictureOUT22.BackgroundImage = My.Resources.led_spento
             Else
@@ -274,14 +242,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut23_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut23.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H40) <> 0 Then
+            If (st(0) And &H40) <> 0 Then
                 st(0) = st(0) And &HFFFFFFBF
                 PictureOUT23.BackgroundImage = My.Resources.led_spento
             Else
@@ -295,14 +260,11 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub ButtonOut24_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonOut24.Click
-        Dim strDisplay(0) As Object
         Dim st(1) As Integer
-        Dim temp As Integer
         Timer4.Stop()
         Try
             st = mRtu.Read_Holding_Registers(&H4, 1)
-            temp = st(0)
-            If (temp And &H80) <> 0 Then
+            If (st(0) And &H80) <> 0 Then
                 ' &HFFFFFF7F is Not &H80, so it clears bit 7 only. For example, &HFF becomes &H7F.
                 st(0) = st(0) And &HFFFFFF7F
                 PictureOUT24.BackgroundImage = My.Resources.led_spento

@@ -8,7 +8,7 @@ Public Class ConnessioneTest
             b.F.btnAvanti.PerformClick()
             b.F.btnRicercaAut.PerformClick()
             Assert.True(Banco.Attendi(Function() b.Passo() = 8, 30))
-            Assert.Contains("/dev/ttyUSB0 Addr : 3 Baud : 2400 Parity : " & b.F.cmbModbusParity.Items(0), b.UltimoMessaggio())
+            Assert.Contains(Banco.Porta & " Addr : 3 Baud : 2400 Parity : " & b.F.cmbModbusParity.Items(0), b.UltimoMessaggio())
             Assert.Equal(Testi.StConnesso & "105", b.F.txtStato.Text)
             Assert.True(b.F.pBarRicercaAut.Value > 0)
         End Using
