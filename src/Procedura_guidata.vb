@@ -15,7 +15,7 @@ Partial Public Class Procedura_guidata
 
     'questa variabile globale serve per uscire o no dalla procedura di errore
     ''' <summary>
-    ''' Like tabs, ricautComs is Nothing until assigned.
+    ''' ricautComs is Nothing until assigned.
     ''' </summary>
     Dim ricautComs As String()
     ''' <summary>
